@@ -16,10 +16,10 @@ Public Class Form2
         ' leaves visibility unchanged.
         If e.NewValue = CheckState.Checked Then
             ' List items must be in the same order as the layers in Entities.
-            DirectCast(DirectCast(DXFImportDemoVb.FCADImage.converter.layers, DXFImport.DXFGroup).Entities(e.Index), DXFImport.DXFLayer).visible = True
+            DirectCast(DXFImportDemoVb.FCADImage.converter.layers.Entities(e.Index), DXFImport.DXFLayer).visible = True
         End If
         If e.NewValue = CheckState.Unchecked Then
-            DirectCast(DirectCast(DXFImportDemoVb.FCADImage.converter.layers, DXFImport.DXFGroup).Entities(e.Index), DXFImport.DXFLayer).visible = False
+            DirectCast(DXFImportDemoVb.FCADImage.converter.layers.Entities(e.Index), DXFImport.DXFLayer).visible = False
         End If
         Me.Close()
     End Sub
